@@ -430,6 +430,7 @@ Partial Public Class frmMAIN
         handofjustice()
         gloom()
         famine()
+        exile()
         eternity()
         enigma()
         duress()
@@ -658,7 +659,7 @@ Partial Public Class frmMAIN
             chaos()
         End If
 
-        If chk_SHAEL.Checked = True And chk_UM.Checked = True And chk_IO.Checked = True Then
+        If chk_SHAEL.Checked = True And chk_UM.Checked = True And chk_TIR.Checked = True Then
             crescentmoon()
         End If
 
@@ -683,8 +684,6 @@ Partial Public Class frmMAIN
         End If
 
         If chk_VEX.Checked = True And chk_OHM.Checked = True And chk_IST.Checked = True And chk_DOL.Checked = True Then
-            ' exile() is called only from here; the list built by chk_RUNEWORDALL does not include
-            ' it.
             exile()
         End If
 
@@ -732,7 +731,7 @@ Partial Public Class frmMAIN
             wind()
         End If
 
-        If chk_JAH.Checked = True And chk_LO.Checked = True And chk_MAL.Checked = True And chk_MAL.Checked = True Then
+        If chk_JAH.Checked = True And chk_LO.Checked = True And chk_MAL.Checked = True And chk_GUL.Checked = True Then
             brand()
         End If
 

@@ -1,0 +1,48 @@
+Imports Xunit
+
+Public Class RunewordFinderTests
+    Inherits MainWindowTest
+
+    <Fact>
+    Public Sub TickedRunesAndItemBoxListTheirRuneword()
+        Dim w = MainWindow
+        Click(w.chk_TIR, w.chk_EL, w.chk_SAM)
+        Assert.Contains("Steel", w.txtDISPLAY.Text)
+
+        Click(w.chk_EL)
+        Assert.DoesNotContain("Steel", w.txtDISPLAY.Text)
+
+        Click(w.chk_EL, w.chk_SAM)
+        Assert.DoesNotContain("Steel", w.txtDISPLAY.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RunesWithNoItemBoxListNothing()
+        Dim w = MainWindow
+        Click(w.chk_COL1ALL, w.chk_All2, w.chk_all3)
+        Assert.Equal("", w.txtDISPLAY.Text)
+    End Sub
+
+    <Fact>
+    Public Sub EveryChangeRebuildsTheListingInsteadOfAddingToIt()
+        Dim w = MainWindow
+        Click(w.chk_TIR, w.chk_EL, w.chk_SAM, w.chk_ZOD, w.chk_ZOD)
+        Assert.Single(Split(w.txtDISPLAY.Text, Environment.NewLine).Where(Function(line) line = "Steel"))
+    End Sub
+
+    <Fact>
+    Public Sub EachBlockIsListedForTheRunesItNames()
+        Dim w = MainWindow
+        ' Crescent Moon: [SHAEL] [UM] [TIR]
+        Click(w.chk_ASP, w.chk_SHAEL, w.chk_UM, w.chk_IO)
+        Assert.DoesNotContain("Crescent Moon", w.txtDISPLAY.Text)
+        Click(w.chk_IO, w.chk_TIR)
+        Assert.Contains("Crescent Moon", w.txtDISPLAY.Text)
+
+        ' Brand: [Jah] [LO] [MAL] [GUL]
+        Click(w.chk_MISSILE, w.chk_JAH, w.chk_LO, w.chk_MAL)
+        Assert.DoesNotContain("Brand", w.txtDISPLAY.Text)
+        Click(w.chk_GUL)
+        Assert.Contains("Brand", w.txtDISPLAY.Text)
+    End Sub
+End Class
