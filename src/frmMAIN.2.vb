@@ -387,9 +387,10 @@ Partial Public Class frmMAIN
 
         End If
 
-        ' These calls append after whatever the last calc() run left in txtDISPLAY. Nothing clears
-        ' the text first, and no rune box is tested here, only each method's own item box. Each &=
+        ' The text that the last calc() run left is cleared first, or the runewords it listed would
+        ' show twice. No rune box is tested here, only each method's own item box. Each &=
         ' rebuilds the whole control text, so the cost grows with the length already shown.
+        txtDISPLAY.Text = ""
         treach()
         rain()
         principle()

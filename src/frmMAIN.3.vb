@@ -138,7 +138,8 @@ Partial Public Class frmMAIN
             txtDISPLAY.Text &= "+3-8 Magic Absorb" & Environment.NewLine
             txtDISPLAY.Text &= "Attacker Takes Damage of 14" & Environment.NewLine
             txtDISPLAY.Text &= "--------------------------" & Environment.NewLine
-        ElseIf chk_WEAPONS.Checked = True Then
+        End If
+        If chk_WEAPONS.Checked = True Then
             txtDISPLAY.Text &= Environment.NewLine
             txtDISPLAY.Text &= "(4 Socket Swords/Shields)" & Environment.NewLine
             txtDISPLAY.Text &= "*****1.10+ Ladder Only*****" & Environment.NewLine
@@ -229,7 +230,8 @@ Partial Public Class frmMAIN
             txtDISPLAY.Text &= "+10% To Maximum Fire Resist" & Environment.NewLine
             txtDISPLAY.Text &= "+15-21 Fire Absorb" & Environment.NewLine
             txtDISPLAY.Text &= "--------------------------" & Environment.NewLine
-        ElseIf chk_WEAPONS.Checked = True Then
+        End If
+        If chk_WEAPONS.Checked = True Then
             txtDISPLAY.Text &= Environment.NewLine
             txtDISPLAY.Text &= "(4 Socket Weapons/Shields)" & Environment.NewLine
             txtDISPLAY.Text &= "*****1.10+ Ladder Only*****" & Environment.NewLine

@@ -67,7 +67,6 @@ Partial Public Class frmMAIN
             txtDISPLAY.Text += Environment.NewLine
             txtDISPLAY.Text += "(2 Socket Shields)" & Environment.NewLine
             txtDISPLAY.Text += "Splendor" & Environment.NewLine
-            txtDISPLAY.Text += "+1 To All Skills" & Environment.NewLine
             txtDISPLAY.Text += "[ETH] [LUM]" & Environment.NewLine
             txtDISPLAY.Text += "+1 To All Skills" & Environment.NewLine
             txtDISPLAY.Text += "+10% Faster Cast Rate" & Environment.NewLine

@@ -23,15 +23,17 @@ Public Class ItemBoxTests
     <Fact>
     Public Sub AllRunewordsYesTicksEveryItemBoxAndListsEveryRuneword()
         Dim w = MainWindow
+        Click(w.chk_TIR, w.chk_EL)
         AnswerNextQuestion("Yes")
         Click(w.chk_RUNEWORDALL)
 
         Assert.Equal("Warning", Asked)
         Assert.True(w.chk_RUNEWORDALL.Checked)
         Assert.All(ItemBoxes(w), Sub(box) Assert.True(box.Checked, box.Name))
-        ' One dashed line closes each block: the 77 runewords, Fortitude twice.
-        Dim blocks = Split(w.txtDISPLAY.Text, Environment.NewLine).Count(Function(line) line = "--------------------------")
-        Assert.Equal(78, blocks)
+        ' One dashed line closes each block: the 77 runewords, Fortitude, Spirit and Phoenix twice.
+        Dim lines = Split(w.txtDISPLAY.Text, Environment.NewLine)
+        Assert.Equal(80, lines.Count(Function(line) line = "--------------------------"))
+        Assert.Single(lines.Where(Function(line) line = "Steel"))
         Assert.Contains("Exile", w.txtDISPLAY.Text)
     End Sub
 

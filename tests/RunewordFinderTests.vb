@@ -45,4 +45,14 @@ Public Class RunewordFinderTests
         Click(w.chk_GUL)
         Assert.Contains("Brand", w.txtDISPLAY.Text)
     End Sub
+
+    <Fact>
+    Public Sub ShieldAndWeaponBlocksAreBothListed()
+        Dim w = MainWindow
+        Click(w.chk_Shields, w.chk_WEAPONS, w.chk_TAL, w.chk_THUL, w.chk_ORT, w.chk_AMN, w.chk_VEX, w.chk_LO, w.chk_JAH)
+        Assert.Contains("Cold Resist +35%", w.txtDISPLAY.Text)
+        Assert.Contains("7% Life Stolen Per Hit", w.txtDISPLAY.Text)
+        Assert.Contains("+50 To Life", w.txtDISPLAY.Text)
+        Assert.Contains("14% Mana Stolen Per Hit", w.txtDISPLAY.Text)
+    End Sub
 End Class
