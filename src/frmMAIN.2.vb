@@ -200,10 +200,10 @@ Partial Public Class frmMAIN
 
    
     ''' <summary>
-    ''' The Handles clause, not the method name, ties this to chk_All2. As with the first group, the
-    ''' eleven rune boxes trigger calc() through their own handlers.
+    ''' Second group of eleven runes. As with the first group, the eleven rune boxes trigger calc()
+    ''' through their own handlers.
     ''' </summary>
-    Private Sub CheckBox2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_All2.CheckedChanged
+    Private Sub chk_All2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_All2.CheckedChanged
         If chk_All2.Checked = True Then
             chk_SOL.Checked = True
             chk_SHAEL.Checked = True
@@ -517,10 +517,7 @@ Partial Public Class frmMAIN
         calc()
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause ties this to chk_AH despite the method name.
-    ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_AH.CheckedChanged
+    Private Sub chk_AH_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_AH.CheckedChanged
         calc()
     End Sub
 
